@@ -1,0 +1,78 @@
+Public Class Form1
+    Private Sub EuroCalc_Click(sender As Object, e As EventArgs) Handles EuroCalc.Click
+        ' The text is converted to Decimal in the current culture before the call, so it must be
+        ' numeric; empty or non-numeric input throws here.
+        EuroText.Text = USDtoEuro(USDText.Text)
+    End Sub
+    Public Function USDtoEuro(d As Decimal) As Decimal
+
+
+        ' The product is computed in Double and narrowed back to Decimal, so results can carry
+        ' binary rounding. Example: 100 gives 83.
+        Dim euroToUSD As Decimal = Convert.ToDouble(d) * 0.83
+
+        Return euroToUSD
+
+    End Function
+    Public Function USDtoEther(d As Decimal) As Decimal
+        Dim EthertoUSD As Decimal = Convert.ToDouble(d) * 0.00062
+
+        Return EthertoUSD
+
+    End Function
+    Public Function USDtoSol(d As Decimal) As Decimal
+        Dim SoltoUSD As Decimal = Convert.ToDouble(d) * 3.64
+
+        Return SoltoUSD
+
+    End Function
+    Public Function USDtoWon(d As Decimal) As Decimal
+        ' Example: 10 dollars gives 11196.8 won.
+        Dim WontoUSD As Decimal = Convert.ToDouble(d) * 1119.68
+
+        Return WontoUSD
+
+    End Function
+    Public Function USDtoRial(d As Decimal) As Decimal
+        Dim RialtoUSD As Decimal = Convert.ToDouble(d) * 0.38
+
+        Return RialtoUSD
+
+    End Function
+    Public Function USDtoLite(d As Decimal) As Decimal
+        Dim LitetoUSD As Decimal = Convert.ToDouble(d) * 0.00068
+
+        Return LitetoUSD
+
+    End Function
+
+    Private Sub EtherCalc_Click(sender As Object, e As EventArgs) Handles EtherCalc.Click
+        EtherText.Text = USDtoEther(USDText.Text)
+    End Sub
+
+    Private Sub SolCalc_Click(sender As Object, e As EventArgs) Handles SolCalc.Click
+        SolText.Text = USDtoSol(USDText.Text)
+    End Sub
+
+    Private Sub WonCalc_Click(sender As Object, e As EventArgs) Handles WonCalc.Click
+        WonText.Text = USDtoWon(USDText.Text)
+    End Sub
+
+    Private Sub RialCalc_Click(sender As Object, e As EventArgs) Handles RialCalc.Click
+        RialText.Text = USDtoRial(USDText.Text)
+    End Sub
+
+    Private Sub LiteCalc_Click(sender As Object, e As EventArgs) Handles LiteCalc.Click
+        LiteText.Text = USDtoLite(USDText.Text)
+    End Sub
+
+    Private Sub Clear_Click(sender As Object, e As EventArgs) Handles Clear.Click
+        ' Only the result boxes are emptied; the dollar input keeps its value.
+        EuroText.Text = String.Empty
+        EtherText.Text = String.Empty
+        SolText.Text = String.Empty
+        WonText.Text = String.Empty
+        RialText.Text = String.Empty
+        LiteText.Text = String.Empty
+    End Sub
+End Class
