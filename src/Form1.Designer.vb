@@ -100,7 +100,7 @@ Partial Class Form1
         Me.TextBox3.ReadOnly = True
         Me.TextBox3.Size = New System.Drawing.Size(47, 55)
         Me.TextBox3.TabIndex = 9
-        Me.TextBox3.Text = "£"
+        Me.TextBox3.Text = "€"
         '
         'EuroCalc
         '

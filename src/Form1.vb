@@ -1,8 +1,12 @@
 Public Class Form1
     Private Sub EuroCalc_Click(sender As Object, e As EventArgs) Handles EuroCalc.Click
-        ' The text is converted to Decimal in the current culture before the call, so it must be
-        ' numeric; empty or non-numeric input throws here.
-        EuroText.Text = USDtoEuro(USDText.Text)
+        ' The text is converted to Decimal in the current culture before the call; empty or
+        ' non-numeric input can't be converted and leaves the result box empty.
+        Try
+            EuroText.Text = USDtoEuro(USDText.Text)
+        Catch ex As InvalidCastException
+            EuroText.Text = String.Empty
+        End Try
     End Sub
     Public Function USDtoEuro(d As Decimal) As Decimal
 
@@ -47,23 +51,43 @@ Public Class Form1
     End Function
 
     Private Sub EtherCalc_Click(sender As Object, e As EventArgs) Handles EtherCalc.Click
-        EtherText.Text = USDtoEther(USDText.Text)
+        Try
+            EtherText.Text = USDtoEther(USDText.Text)
+        Catch ex As InvalidCastException
+            EtherText.Text = String.Empty
+        End Try
     End Sub
 
     Private Sub SolCalc_Click(sender As Object, e As EventArgs) Handles SolCalc.Click
-        SolText.Text = USDtoSol(USDText.Text)
+        Try
+            SolText.Text = USDtoSol(USDText.Text)
+        Catch ex As InvalidCastException
+            SolText.Text = String.Empty
+        End Try
     End Sub
 
     Private Sub WonCalc_Click(sender As Object, e As EventArgs) Handles WonCalc.Click
-        WonText.Text = USDtoWon(USDText.Text)
+        Try
+            WonText.Text = USDtoWon(USDText.Text)
+        Catch ex As InvalidCastException
+            WonText.Text = String.Empty
+        End Try
     End Sub
 
     Private Sub RialCalc_Click(sender As Object, e As EventArgs) Handles RialCalc.Click
-        RialText.Text = USDtoRial(USDText.Text)
+        Try
+            RialText.Text = USDtoRial(USDText.Text)
+        Catch ex As InvalidCastException
+            RialText.Text = String.Empty
+        End Try
     End Sub
 
     Private Sub LiteCalc_Click(sender As Object, e As EventArgs) Handles LiteCalc.Click
-        LiteText.Text = USDtoLite(USDText.Text)
+        Try
+            LiteText.Text = USDtoLite(USDText.Text)
+        Catch ex As InvalidCastException
+            LiteText.Text = String.Empty
+        End Try
     End Sub
 
     Private Sub Clear_Click(sender As Object, e As EventArgs) Handles Clear.Click

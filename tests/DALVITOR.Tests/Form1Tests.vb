@@ -42,13 +42,18 @@ Public Class Form1Tests
         Assert.Equal(expected, Box(result).Text)
     End Sub
 
-    <Fact>
-    Public Sub ClearEmptiesTheResultsAndKeepsTheInput()
-        Dim results = {"EuroText", "EtherText", "SolText", "WonText", "RialText", "LiteText"}
-        Box("USDText").Text = "100"
+    Private ReadOnly results As String() = {"EuroText", "EtherText", "SolText", "WonText", "RialText", "LiteText"}
+
+    Private Sub CalculateAll(usd As String)
+        Box("USDText").Text = usd
         For Each calc In {"EuroCalc", "EtherCalc", "SolCalc", "WonCalc", "RialCalc", "LiteCalc"}
             ClickButton(calc)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheResultsAndKeepsTheInput()
+        CalculateAll("100")
         Assert.All(results, Sub(name) Assert.NotEqual("", Box(name).Text))
         ClickButton("Clear")
         Assert.All(results, Sub(name) Assert.Equal("", Box(name).Text))
@@ -56,8 +61,9 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CalculateWithEmptyInputThrows()
-        Assert.Throws(Of InvalidCastException)(Sub() ClickButton("EuroCalc"))
-        Assert.Equal("", Box("EuroText").Text)
+    Public Sub CalculateWithNonNumericInputEmptiesTheResults()
+        CalculateAll("100")
+        CalculateAll("abc")
+        Assert.All(results, Sub(name) Assert.Equal("", Box(name).Text))
     End Sub
 End Class
