@@ -13,40 +13,28 @@ Public Class Form1
 
         ' The product is computed in Double and narrowed back to Decimal, so results can carry
         ' binary rounding. Example: 100 gives 83.
-        Dim euroToUSD As Decimal = Convert.ToDouble(d) * 0.83
-
-        Return euroToUSD
+        Return Convert.ToDouble(d) * 0.83
 
     End Function
     Public Function USDtoEther(d As Decimal) As Decimal
-        Dim EthertoUSD As Decimal = Convert.ToDouble(d) * 0.00062
-
-        Return EthertoUSD
+        Return Convert.ToDouble(d) * 0.00062
 
     End Function
     Public Function USDtoSol(d As Decimal) As Decimal
-        Dim SoltoUSD As Decimal = Convert.ToDouble(d) * 3.64
-
-        Return SoltoUSD
+        Return Convert.ToDouble(d) * 3.64
 
     End Function
     Public Function USDtoWon(d As Decimal) As Decimal
         ' Example: 10 dollars gives 11196.8 won.
-        Dim WontoUSD As Decimal = Convert.ToDouble(d) * 1119.68
-
-        Return WontoUSD
+        Return Convert.ToDouble(d) * 1119.68
 
     End Function
     Public Function USDtoRial(d As Decimal) As Decimal
-        Dim RialtoUSD As Decimal = Convert.ToDouble(d) * 0.38
-
-        Return RialtoUSD
+        Return Convert.ToDouble(d) * 0.38
 
     End Function
     Public Function USDtoLite(d As Decimal) As Decimal
-        Dim LitetoUSD As Decimal = Convert.ToDouble(d) * 0.00068
-
-        Return LitetoUSD
+        Return Convert.ToDouble(d) * 0.00068
 
     End Function
 
