@@ -13,28 +13,28 @@ Public Class Form1
 
         ' The product is computed in Double and narrowed back to Decimal, so results can carry
         ' binary rounding. Example: 100 gives 83.
-        Return Convert.ToDouble(d) * 0.83
+        Return d * 0.83
 
     End Function
     Public Function USDtoEther(d As Decimal) As Decimal
-        Return Convert.ToDouble(d) * 0.00062
+        Return d * 0.00062
 
     End Function
     Public Function USDtoSol(d As Decimal) As Decimal
-        Return Convert.ToDouble(d) * 3.64
+        Return d * 3.64
 
     End Function
     Public Function USDtoWon(d As Decimal) As Decimal
         ' Example: 10 dollars gives 11196.8 won.
-        Return Convert.ToDouble(d) * 1119.68
+        Return d * 1119.68
 
     End Function
     Public Function USDtoRial(d As Decimal) As Decimal
-        Return Convert.ToDouble(d) * 0.38
+        Return d * 0.38
 
     End Function
     Public Function USDtoLite(d As Decimal) As Decimal
-        Return Convert.ToDouble(d) * 0.00068
+        Return d * 0.00068
 
     End Function
 
